@@ -75,6 +75,30 @@ Public Class Form1
             FillTree("TV.ini")
         End If
     End Sub
+
+    Private Sub FillTree(ByVal file As String)
+        ' Replaces the tree with the list: each [Section] line becomes a node without a Tag, each
+        ' Name=URL line a channel under the last section, with its URL as Tag.
+        Dim section As System.Windows.Forms.TreeNode = Nothing
+        Dim node As System.Windows.Forms.TreeNode
+        Dim i As Integer
+        TreeView1.Nodes.Clear()
+        For Each line As String In System.IO.File.ReadAllLines(file)
+            line = line.Trim()
+            i = line.IndexOf("=")
+            If line.StartsWith("[") AndAlso line.EndsWith("]") Then
+                section = TreeView1.Nodes.Add(line.Substring(1, line.Length - 2))
+            ElseIf i > 0 Then
+                If section Is Nothing Then
+                    node = TreeView1.Nodes.Add(line.Substring(0, i))
+                Else
+                    node = section.Nodes.Add(line.Substring(0, i))
+                End If
+                node.Tag = line.Substring(i + 1)
+            End If
+        Next
+    End Sub
+
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
         If My.Computer.FileSystem.FileExists("Rad.ini") Then
             FillTree("Rad.ini")
@@ -113,6 +137,8 @@ Public Class Form1
         Me.Enabled = False
         AxWindowsMediaPlayer1.URL = ""
         MsgBox("Your 15 mins trial has ended, You can re-run the program for another 15 mins or" & vbCr & "Activate the program by re-running the program and entering a valid serial number when prompted.")
+        ' Mono ignores Close on a disabled form.
+        Me.Enabled = True
         Me.Close()
     End Sub
 
