@@ -1,6 +1,3 @@
-Imports System.Windows.Forms
-Imports Xunit
-
 ' Each test starts Form1 as the program does, in trial mode: the serial prompt and the message
 ' after it are closed unanswered, which is a wrong serial.
 Public Class Form1Tests
